@@ -19,10 +19,8 @@ Module Drive
         Assert.All(all, Sub(button) Assert.True(button.Visible))
     End Sub
 
-    Sub Tick(ByVal timer As Timer, ByVal times As Integer)
-        For i As Integer = 1 To times
-            Raise(timer, "OnTick", EventArgs.Empty)
-        Next
+    Sub Tick(ByVal timer As Timer)
+        Raise(timer, "OnTick", EventArgs.Empty)
     End Sub
 
     Sub Press(ByVal button As Control, ByVal x As Integer, ByVal y As Integer)

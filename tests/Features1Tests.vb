@@ -15,7 +15,7 @@ Public Class Features1Tests
             Assert.Equal(250, form.tmrTheme.Interval)
             Dim seen As New HashSet(Of Integer)
             For i As Integer = 1 To 200
-                Tick(form.tmrTheme, 1)
+                Tick(form.tmrTheme)
                 Dim theme As Integer = form.scButton.ButtonTheme
                 Assert.InRange(theme, 0, 46)
                 Assert.Equal("Button" & (theme + 1), form.scButton.Caption)
@@ -32,12 +32,12 @@ Public Class Features1Tests
             Assert.True(form.tmrCustomPos.Enabled)
             Assert.Equal(1000, form.tmrCustomPos.Interval)
             Dim before() As String = {Pixels(Draw(caption)), Pixels(Draw(icon)), Pixels(Draw(tint))}
-            Tick(form.tmrCustomPos, 1)
+            Tick(form.tmrCustomPos)
             Assert.NotEqual(before(0), Pixels(Draw(caption)))
             Assert.NotEqual(before(1), Pixels(Draw(icon)))
             Assert.NotEqual(before(2), Pixels(Draw(tint)))
             For i As Integer = 1 To 200
-                Tick(form.tmrCustomPos, 1)
+                Tick(form.tmrCustomPos)
                 Assert.InRange(caption.z_CaptionPosLeft, 0, 200)
                 Assert.InRange(caption.CaptionPosTop, 0, 70)
                 Assert.InRange(icon.z_IconSize, 20, 60)

@@ -13,7 +13,7 @@ Public Class Features2Tests
             Assert.True(form.tmrSymbol.Enabled)
             Assert.Equal(100, form.tmrSymbol.Interval)
             For i As Integer = 1 To 200
-                Tick(form.tmrSymbol, 1)
+                Tick(form.tmrSymbol)
                 Assert.InRange(form.AxSonicClickSuper17.ModeValue, 1, 30)
                 Assert.InRange(form.AxSonicClickSuper18.ModeValue, 31, 80)
             Next
