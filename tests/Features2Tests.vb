@@ -79,6 +79,8 @@ Public Class Features2Tests
     Sub IconGrowsAfterADrawUnderTheMouse()
         Using form As New Features_2.Form1()
             Dim button = form.AxSonicClickSuper22
+            ' The first draw, before the mouse comes, already shows the icon.
+            Assert.Equal(Color.White.ToArgb(), Draw(button).GetPixel(20, 20).ToArgb())
             Raise(button, "OnMouseEnter", EventArgs.Empty)
             Draw(button)
             Assert.Equal(90, button.z_IconSize)
